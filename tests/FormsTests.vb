@@ -37,12 +37,14 @@ Public Class FormsTests
         Assert.Equal({"About", "config"}, seen)
     End Sub
 
-    <Fact>
-    Public Sub AboutCloseButtonClosesTheBox()
-        Using about As New Timer.About()
-            about.Show()
-            Find(Of Button)(about, "BtnAClose").PerformClick()
-            Assert.True(about.IsDisposed)
+    <Theory>
+    <InlineData(GetType(Timer.About), "BtnAClose")>
+    <InlineData(GetType(Timer.config), "btnExit")>
+    Public Sub AboutCloseAndConfigurationExitCloseTheirWindow(formType As Type, button As String)
+        Using form = CType(Activator.CreateInstance(formType), Form)
+            form.Show()
+            Find(Of Button)(form, button).PerformClick()
+            Assert.True(form.IsDisposed)
         End Using
     End Sub
 
@@ -101,15 +103,6 @@ Public Class FormsTests
             Assert.False(Find(Of CheckBox)(form, "MinuteCheckbox").Checked)
             Assert.True(Find(Of CheckBox)(form, "CountdownCheckbox").Checked)
             Assert.True(Find(Of CheckBox)(form, "TimeDoneCheckbox").Checked)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub ExitClosesTheConfigurationWindow()
-        Using form As New Timer.config()
-            form.Show()
-            Find(Of Button)(form, "btnExit").PerformClick()
-            Assert.True(form.IsDisposed)
         End Using
     End Sub
 
