@@ -30,7 +30,7 @@ Partial Public Class config
             If odialog.FileName <> "" Then
                 ' The import boxes are read-only, so Browse and Reset Defaults are the only ways
                 ' their text changes.
-                txtBoxImport.Text = Trim(odialog.FileName.ToString)
+                txtBoxImport.Text = Trim(odialog.FileName)
             End If
         End If
     End Sub
@@ -42,7 +42,7 @@ Partial Public Class config
 
         If odialog.ShowDialog() = DialogResult.OK Then
             If odialog.FileName <> "" Then
-                txtBoxImport2.Text = Trim(odialog.FileName.ToString)
+                txtBoxImport2.Text = Trim(odialog.FileName)
             End If
         End If
     End Sub
@@ -54,7 +54,7 @@ Partial Public Class config
 
         If odialog.ShowDialog() = DialogResult.OK Then
             If odialog.FileName <> "" Then
-                txtBoxImport3.Text = Trim(odialog.FileName.ToString)
+                txtBoxImport3.Text = Trim(odialog.FileName)
             End If
         End If
     End Sub
